@@ -1,0 +1,14 @@
+''' <summary>
+''' One line of a cash-out order. The product code and name are carried alongside ProductID.
+''' </summary>
+Public Class CashOutOrderDetail
+    Property TransactionID As Integer
+    Property ComputerID As Integer
+    Property OrderDetailID As Integer
+    Property ProductID As Integer
+    Property ProductCode As String
+    Property ProductName As String
+    Private _CashOutPrice As String
+    Property CashOutType As Integer
+    Property OrderStatusID As Integer
+End Class
