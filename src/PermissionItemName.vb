@@ -9,6 +9,7 @@ Public Class PermissionItemName
 			Return _PermissionItemNameID
 		End Get
 		Set(value As Integer)
+			_PermissionItemNameID = value
 		End Set
 	End Property
 	Dim _PermissionItemID As Integer
