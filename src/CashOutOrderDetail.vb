@@ -9,6 +9,14 @@ Public Class CashOutOrderDetail
     Property ProductCode As String
     Property ProductName As String
     Private _CashOutPrice As String
+    Property CashOutPrice() As String
+        Get
+            Return _CashOutPrice
+        End Get
+        Set(value As String)
+            _CashOutPrice = value
+        End Set
+    End Property
     Property CashOutType As Integer
     Property OrderStatusID As Integer
 End Class

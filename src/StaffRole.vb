@@ -14,6 +14,14 @@ Public Class StaffRole
 	End Property
 
 	Dim _StaffRoleLevel As Integer
+	Public Property StaffRoleLevel() As Integer
+		Get
+			Return _StaffRoleLevel
+		End Get
+		Set(value As Integer)
+			_StaffRoleLevel = value
+		End Set
+	End Property
 
 	Dim _StaffRoleName As String
 	Public Property StaffRoleName() As String
